@@ -9,5 +9,8 @@ Public Class PaginaTests
         For Each texto In {"PARTES DEL CUERPO", "id=""droppartedelcuerpo""", "id=""txtnombre""", "id=""btnguardar""", "id=""dropbusqueda"""}
             Assert.Contains(texto, html)
         Next
+        For Each script In {"js/jquery-1.5.2.min.js", "js/sexyalertbox.v1.2.jquery.js"}
+            Assert.Equal(200, CInt(Sitio.GetAsync(script).Result.StatusCode))
+        Next
     End Sub
 End Class
