@@ -21,7 +21,7 @@ Public Class WSPartedelcuerpo
 
     <WebMethod()>
     Public Function PartedelcuerpoBuscar(idpartedelcuerpo As Integer) As List(Of Dictionary(Of String, Object))
-        Return Consulta("SELECT idpartesuperior, nombre FROM partedelcuerpo WHERE idpartedelcuerpo = ?", idpartedelcuerpo)
+        Return Consulta("SELECT idpartesuperior, nombre, masculino, femenino FROM partedelcuerpo WHERE idpartedelcuerpo = ?", idpartedelcuerpo)
     End Function
 
     <WebMethod()>

@@ -51,7 +51,7 @@ Public Class privado_partedelcuerpo_aspx
             vbTab & "<link rel=""stylesheet"" href=""../css/sexyalertbox.css"" type=""text/css"" media=""screen"" />" & vbCrLf &
             vbTab & vbCrLf &
             "    <!--[if lt IE 9]>" & vbCrLf &
-            vbTab & "<link rel=""stylesheet"" href=""css/ie.css"" type=""text/css"" media=""screen"" />" & vbCrLf &
+            vbTab & "<link rel=""stylesheet"" href=""../css/ie.css"" type=""text/css"" media=""screen"" />" & vbCrLf &
             vbTab & "<script src=""http://html5shim.googlecode.com/svn/trunk/html5.js""></script>" & vbCrLf &
             vbTab & "<![endif]-->" & vbCrLf &
             vbTab & "<script src=""../js/jquery-1.5.2.min.js"" type=""text/javascript""></script>" & vbCrLf &
@@ -148,7 +148,7 @@ Public Class privado_partedelcuerpo_aspx
             "                    $.ajax({" & vbCrLf &
             "                        type: ""POST""," & vbCrLf &
             "                        url: ""../WSPartedelcuerpo.asmx/PartedelcuerpoGuardar""," & vbCrLf &
-            "                        data: '{nombre: ""' + nombre + '"",masculino: ' + dropmasculino + ',femenino: ' + dropfemenino + ',partesuperior: ' + idpartedelcuerpo + '}'," & vbCrLf &
+            "                        data: '{nombre: ' + JSON.stringify(nombre) + ',masculino: ' + dropmasculino + ',femenino: ' + dropfemenino + ',partesuperior: ' + idpartedelcuerpo + '}'," & vbCrLf &
             "                        contentType: ""application/json; charset=utf-8""," & vbCrLf &
             "                        dataType: ""json""," & vbCrLf &
             "                        success: guardarsi," & vbCrLf &
@@ -176,9 +176,7 @@ Public Class privado_partedelcuerpo_aspx
             "                    });" & vbCrLf &
             "                }" & vbCrLf &
             "                function guardarno(msg) {" & vbCrLf &
-            "                    $.each(msg.d, function () {" & vbCrLf &
-            "                        Sexy.error(""<h1>Control Medico Web</h1><p>"" + msg.responseText + ""</p>"");" & vbCrLf &
-            "                    });" & vbCrLf &
+            "                    Sexy.error(""<h1>Control Medico Web</h1><p>"" + msg.responseText + ""</p>"");" & vbCrLf &
             "                }" & vbCrLf &
             vbCrLf &
             vbCrLf &
@@ -203,6 +201,8 @@ Public Class privado_partedelcuerpo_aspx
             "                    $.each(msg.d, function () {" & vbCrLf &
             "                        document.getElementById('droppartedelcuerpo').value = this.idpartesuperior;" & vbCrLf &
             "                        document.getElementById('txtnombre').value = this.nombre;" & vbCrLf &
+            "                        document.getElementById('dropmasculino').value = this.masculino;" & vbCrLf &
+            "                        document.getElementById('dropfemenino').value = this.femenino;" & vbCrLf &
             "                        document.getElementById('btnactualizar').style.display = '';" & vbCrLf &
             "                        document.getElementById('btneliminar').style.display = '';" & vbCrLf &
             "                        document.getElementById('btncancelar').style.display = '';" & vbCrLf &
@@ -228,7 +228,7 @@ Public Class privado_partedelcuerpo_aspx
             "                    $.ajax({" & vbCrLf &
             "                        type: ""POST""," & vbCrLf &
             "                        url: ""../WSPartedelcuerpo.asmx/PartedelcuerpoActualizar""," & vbCrLf &
-            "                        data: '{idparte: ""' + idparte + '"",nombre: ""' + nombre + '"", idpartesuperior: ""' + idpartesuperior + '"", masculino: ""' + dropmasculino + '"",femenino: ""' + dropfemenino + '""}'," & vbCrLf &
+            "                        data: '{idparte: ""' + idparte + '"",nombre: ' + JSON.stringify(nombre) + ', idpartesuperior: ""' + idpartesuperior + '"", masculino: ""' + dropmasculino + '"",femenino: ""' + dropfemenino + '""}'," & vbCrLf &
             "                        contentType: ""application/json; charset=utf-8""," & vbCrLf &
             "                        dataType: ""json""," & vbCrLf &
             "                        success: actualizasi," & vbCrLf &
@@ -246,6 +246,7 @@ Public Class privado_partedelcuerpo_aspx
             "                            Sexy.info(""<h1>Control Medico Web</h1><br/><p>"" + mensaje + ""</p>"");" & vbCrLf &
             "                            var posicion = document.getElementById('dropbusqueda').selectedIndex;" & vbCrLf &
             "                            document.getElementById('dropbusqueda').options[posicion].text = document.getElementById('txtnombre').value;" & vbCrLf &
+            "                            document.getElementById('droppartedelcuerpo').options[posicion].text = document.getElementById('txtnombre').value;" & vbCrLf &
             "                            inicializa();" & vbCrLf &
             "                        }" & vbCrLf &
             vbCrLf &
@@ -255,9 +256,7 @@ Public Class privado_partedelcuerpo_aspx
             "                }" & vbCrLf &
             "                function actualizano(msg) {" & vbCrLf &
             "                    //.responseText" & vbCrLf &
-            "                    $.each(msg.d, function () {" & vbCrLf &
-            "                        Sexy.error(""<h1>Control Medico Web</h1><p>"" + msg.responseText + ""</p>"");" & vbCrLf &
-            "                    });" & vbCrLf &
+            "                    Sexy.error(""<h1>Control Medico Web</h1><p>"" + msg.responseText + ""</p>"");" & vbCrLf &
             "                }" & vbCrLf &
             vbCrLf &
             vbCrLf &
@@ -294,6 +293,7 @@ Public Class privado_partedelcuerpo_aspx
             "                            Sexy.info(""<h1>Control Medico Web</h1><br/><p> Dato eliminado correctamente </p>"");" & vbCrLf &
             "                            var posicion = document.getElementById('dropbusqueda').selectedIndex;" & vbCrLf &
             "                            document.getElementById('dropbusqueda').remove(posicion);" & vbCrLf &
+            "                            document.getElementById('droppartedelcuerpo').remove(posicion);" & vbCrLf &
             "                            inicializa();" & vbCrLf &
             "                        }" & vbCrLf &
             vbCrLf &
@@ -301,9 +301,7 @@ Public Class privado_partedelcuerpo_aspx
             vbCrLf &
             "                }" & vbCrLf &
             "                function eliminano(msg) {" & vbCrLf &
-            "                    $.each(msg.d, function () {" & vbCrLf &
-            "                        Sexy.error(""<h1>Control Medico Web</h1><p>"" + msg.responseText + ""</p>"");" & vbCrLf &
-            "                    });" & vbCrLf &
+            "                    Sexy.error(""<h1>Control Medico Web</h1><p>"" + msg.responseText + ""</p>"");" & vbCrLf &
             "                }" & vbCrLf &
             vbCrLf &
             vbCrLf &

@@ -14,11 +14,11 @@ Public Class ServicioTests
         Return fila.GetProperty("idpartedelcuerpo").GetInt32()
     End Function
 
-    Private Shared Function Buscar(id As Integer) As JsonElement
+    Friend Shared Function Buscar(id As Integer) As JsonElement
         Return Llamar("PartedelcuerpoBuscar", "{idpartedelcuerpo: """ & id & """}")
     End Function
 
-    Private Shared Function Eliminar(id As Integer) As String
+    Friend Shared Function Eliminar(id As Integer) As String
         Return Llamar("PartedelcuerpoEliminar", "{idpartedelcuerpo: """ & id & """}")(0).GetProperty("mensaje").GetString()
     End Function
 
