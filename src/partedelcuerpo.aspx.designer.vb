@@ -444,9 +444,7 @@ Public Class privado_partedelcuerpo_aspx
     Private Function __BuildControl__control4() As HtmlAnchor
         Dim ctrl As HtmlAnchor = New HtmlAnchor()
         ctrl.HRef = "empresa.aspx"
-        Dim literal As LiteralControl = Me.__BuildControl__control5()
-        Dim parser As IParserAccessor = ctrl
-        parser.AddParsedSubObject(literal)
+        CType(ctrl, IParserAccessor).AddParsedSubObject(Me.__BuildControl__control5())
         Dim traceData(4) As Object
         traceData(0) = ctrl
         traceData(1) = Nothing
@@ -557,21 +555,12 @@ Public Class privado_partedelcuerpo_aspx
     <System.Diagnostics.DebuggerNonUserCode()>
     Private Sub __BuildControlTree(ByVal __ctrl As privado_partedelcuerpo_aspx)
         Me.InitializeCulture()
-        Dim header As LiteralControl = Me.__BuildControl__control2()
-        Dim userLabel As Label
-        Dim sidebar As LiteralControl
-        Dim companyLink As HtmlAnchor
-        Dim body As LiteralControl
         Dim parser As IParserAccessor = __ctrl
-        parser.AddParsedSubObject(header)
-        userLabel = Me.__BuildControlusuario()
-        parser.AddParsedSubObject(userLabel)
-        sidebar = Me.__BuildControl__control3()
-        parser.AddParsedSubObject(sidebar)
-        companyLink = Me.__BuildControl__control4()
-        parser.AddParsedSubObject(companyLink)
-        body = Me.__BuildControl__control6()
-        parser.AddParsedSubObject(body)
+        parser.AddParsedSubObject(Me.__BuildControl__control2())
+        parser.AddParsedSubObject(Me.__BuildControlusuario())
+        parser.AddParsedSubObject(Me.__BuildControl__control3())
+        parser.AddParsedSubObject(Me.__BuildControl__control4())
+        parser.AddParsedSubObject(Me.__BuildControl__control6())
     End Sub
 
     <System.Diagnostics.DebuggerNonUserCode()>
